@@ -31,11 +31,12 @@ Public Class RSS
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error Occurred")
         End Try
-        ' Runs even when adding failed; entries are appended to the list, not replacing it.
+        ' Runs even when adding failed; the list is filled anew.
         Call import()
     End Sub
     Public Sub import()
         Dim files As System.Collections.ObjectModel.ReadOnlyCollection(Of String)
+        ComboBox1.Items.Clear()
         Try
             files = My.Computer.FileSystem.GetFiles(Application.StartupPath & "\feeds")
             Dim File As String
@@ -62,12 +63,13 @@ Public Class RSS
             Dim feed As RssFeed = reader.Retrieve(t.Tag)
             Dim ui As RssItem = Nothing
             Dim uc1 As UserControl1
+            RSSviewer.FlowLayoutPanel1.Controls.Clear()
             For Each ui In feed.Items
                 uc1 = New UserControl1
                 uc1.LinkLabel1.Text = ui.Title
                 uc1.LinkLabel1.Tag = ui.Link
                 uc1.Label1.Text = ui.Description
-                RSSviewer.Container.Add(uc1)
+                RSSviewer.FlowLayoutPanel1.Controls.Add(uc1)
             Next
             RSSviewer.Show()
         Catch ex As Exception
