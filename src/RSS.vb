@@ -16,6 +16,7 @@ Public Class RSS
             Dim f As New Form1
             f.Hide()
             f.AxWebBrowser1.Navigate(TextBox1.Text)
+            f.Dispose()
             feed = reader.Retrieve(TextBox1.Text)
             Dim pathforfeeds As String = Application.StartupPath & "\feeds"
             ' The file is named after the feed's description, so feeds sharing a description
@@ -52,7 +53,10 @@ Public Class RSS
                     ComboBox1.Items.Insert(ComboBox1.Items.Count, dFile)
                 End If
             Next
+        Catch ex As DirectoryNotFoundException
+            ' No feed has been added yet.
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error Occurred")
         End Try
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -73,7 +77,7 @@ Public Class RSS
             Next
             RSSviewer.Show()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error Occurred")
         End Try
     End Sub
 
