@@ -43,10 +43,10 @@ Public Class RSS
             Dim File As String
             For Each File In files
                 Dim dFile As New ToolStripMenuItem
-                Dim fileNAme As String = My.Computer.FileSystem.GetName(File)
-                If fileNAme.EndsWith(".afd") Then
+                Dim fileName As String = My.Computer.FileSystem.GetName(File)
+                If fileName.EndsWith(".afd") Then
                     ' Drops the four-character ".afd" suffix: "feed_News.afd" becomes "feed_News".
-                    dFile.Text = fileNAme.Remove(fileNAme.Length - 4)
+                    dFile.Text = fileName.Remove(fileName.Length - 4)
                     ' The file holds only the address typed in add, which Button1 retrieves from
                     ' Tag.
                     dFile.Tag = My.Computer.FileSystem.ReadAllText(File)
